@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class login
     Inherits System.Windows.Forms.Form
 
@@ -496,7 +497,7 @@ Partial Class login
         'Button7
         '
         Me.Button7.BackColor = System.Drawing.Color.Transparent
-        Me.Button7.Image = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Image)
+        Me.Button7.Image = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("QnV0dG9uNy5JbWFnZQ=="))), System.Drawing.Image)
         Me.Button7.Location = New System.Drawing.Point(448, 283)
         Me.Button7.Margin = New System.Windows.Forms.Padding(4)
         Me.Button7.Name = System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))
@@ -534,7 +535,7 @@ Partial Class login
         '
         'nicon
         '
-        Me.nicon.Icon = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Icon)
+        Me.nicon.Icon = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("bmljb24uSWNvbg=="))), System.Drawing.Icon)
         Me.nicon.Text = System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))
         Me.nicon.Visible = True
         '
@@ -609,7 +610,7 @@ Partial Class login
         '
         'ImageList1
         '
-        Me.ImageList1.ImageStream = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Windows.Forms.ImageListStreamer)
+        Me.ImageList1.ImageStream = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("SW1hZ2VMaXN0MS5JbWFnZVN0cmVhbQ=="))), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
         Me.ImageList1.Images.SetKeyName(0, System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("")))
         Me.ImageList1.Images.SetKeyName(1, System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("")))
@@ -617,7 +618,7 @@ Partial Class login
         'PanelCardMenu
         '
         Me.PanelCardMenu.BackColor = System.Drawing.Color.GreenYellow
-        Me.PanelCardMenu.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Image)
+        Me.PanelCardMenu.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("UGFuZWxDYXJkTWVudS5CYWNrZ3JvdW5kSW1hZ2U="))), System.Drawing.Image)
         Me.PanelCardMenu.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PanelCardMenu.Controls.Add(Me.Label3)
         Me.PanelCardMenu.Controls.Add(Me.Button6)
@@ -740,7 +741,7 @@ Partial Class login
         '
         'P_CardOption
         '
-        Me.P_CardOption.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Image)
+        Me.P_CardOption.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("UF9DYXJkT3B0aW9uLkJhY2tncm91bmRJbWFnZQ=="))), System.Drawing.Image)
         Me.P_CardOption.Location = New System.Drawing.Point(-3, -2)
         Me.P_CardOption.Margin = New System.Windows.Forms.Padding(4)
         Me.P_CardOption.Name = System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))
@@ -883,7 +884,7 @@ Partial Class login
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.ForestGreen
-        Me.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Image)
+        Me.BackgroundImage = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("JHRoaXMuQmFja2dyb3VuZEltYWdl"))), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(508, 309)
         Me.Controls.Add(Me.txtSCard)
         Me.Controls.Add(Me.txtHostCard)
@@ -945,7 +946,7 @@ Partial Class login
         Me.Controls.Add(Me.txtid)
         Me.Controls.Add(Me.StatusStrip1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Icon = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String(""))), System.Drawing.Icon)
+        Me.Icon = CType(resources.GetObject(System.Text.Encoding.UTF8.GetString(System.Convert.FromBase64String("JHRoaXMuSWNvbg=="))), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -963,4 +964,90 @@ Partial Class login
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents txtid As System.Windows.Forms.TextBox
+    Friend WithEvents txtcode As System.Windows.Forms.TextBox
+    Friend WithEvents btnlogin As System.Windows.Forms.Button
+    Friend WithEvents Btncancel As System.Windows.Forms.Button
+    Friend WithEvents txtcontactid As System.Windows.Forms.TextBox
+    Friend WithEvents txtip As System.Windows.Forms.TextBox
+    Friend WithEvents txtgname As System.Windows.Forms.TextBox
+    Friend WithEvents txtpaylocationdesc As System.Windows.Forms.TextBox
+    Friend WithEvents txtpaylocation As System.Windows.Forms.TextBox
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btneng As System.Windows.Forms.Button
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tstatmerch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtserverstat As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtservercolor As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblserverprocess As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtatmname As System.Windows.Forms.TextBox
+    Friend WithEvents txtmercode As System.Windows.Forms.TextBox
+    Friend WithEvents txtatmnum As System.Windows.Forms.TextBox
+    Friend WithEvents txtread As System.Windows.Forms.TextBox
+    Friend WithEvents txtgovt As System.Windows.Forms.TextBox
+    Friend WithEvents txtatminit As System.Windows.Forms.TextBox
+    Friend WithEvents txtpaytype As System.Windows.Forms.TextBox
+    Friend WithEvents txtsacctstat As System.Windows.Forms.TextBox
+    Friend WithEvents txtcommand As System.Windows.Forms.TextBox
+    Friend WithEvents txtparams As System.Windows.Forms.TextBox
+    Friend WithEvents txtiserial As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txtadmtype As System.Windows.Forms.TextBox
+    Friend WithEvents txtuid As System.Windows.Forms.TextBox
+    Friend WithEvents txttranstofile As System.Windows.Forms.TextBox
+    Friend WithEvents txtinstidfile As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents txtTerm_pin As System.Windows.Forms.TextBox
+    Friend WithEvents BackgroundWorker4 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents txtavblbal As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents txtFccText As System.Windows.Forms.TextBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents nicon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents SFD1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents PRINTOHOLD As System.Windows.Forms.PictureBox
+    Friend WithEvents txtReceipt As System.Windows.Forms.TextBox
+    Friend WithEvents txtRecievingAcct As System.Windows.Forms.TextBox
+    Friend WithEvents txtWorkTime As System.Windows.Forms.TextBox
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents msp231_31 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents PanelCardMenu As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents PBCard As System.Windows.Forms.PictureBox
+    Friend WithEvents lv As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblcard As System.Windows.Forms.Label
+    Friend WithEvents CardProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents P_CardOption As System.Windows.Forms.PictureBox
+    Friend WithEvents txtCardNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtICCID As System.Windows.Forms.TextBox
+    Friend WithEvents txtCardLinkage As System.Windows.Forms.TextBox
+    Friend WithEvents lblAccesMode As System.Windows.Forms.Label
+    Friend WithEvents btnPopulate As System.Windows.Forms.Button
+    Friend WithEvents txtVanTerminals As System.Windows.Forms.TextBox
+    Friend WithEvents txtCardDataInfo As System.Windows.Forms.TextBox
+    Friend WithEvents txtSpinData As System.Windows.Forms.TextBox
+    Friend WithEvents txtCardDetails As System.Windows.Forms.TextBox
+    Friend WithEvents lblCardSN As System.Windows.Forms.Label
+    Friend WithEvents txtFlashSN As System.Windows.Forms.TextBox
+    Friend WithEvents txtFlashCard As System.Windows.Forms.TextBox
+    Friend WithEvents txtHostCard As System.Windows.Forms.TextBox
+    Friend WithEvents txtSCard As System.Windows.Forms.TextBox
 End Class
